@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents TextBox5 As TextBox
+    Friend WithEvents TextBox6 As TextBox
+    Friend WithEvents TextBox7 As TextBox
+    Friend WithEvents TextBox8 As TextBox
+    Friend WithEvents TextBox9 As TextBox
+    Friend WithEvents TextBox10 As TextBox
+    Friend WithEvents TextBox11 As TextBox
+    Friend WithEvents TextBox12 As TextBox
+    Friend WithEvents TextBox14 As TextBox
+    Friend WithEvents TextBox15 As TextBox
+    Friend WithEvents TextBox16 As TextBox
+    Friend WithEvents TextBox13 As TextBox
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents ComboBox3 As ComboBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents ComboBox4 As ComboBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents ComboBox5 As ComboBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents ComboBox6 As ComboBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents ComboBox7 As ComboBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents ComboBox8 As ComboBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents ComboBox9 As ComboBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents ComboBox10 As ComboBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents ComboBox11 As ComboBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents ComboBox12 As ComboBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents ComboBox13 As ComboBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents ComboBox14 As ComboBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents ComboBox15 As ComboBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents ComboBox16 As ComboBox
+    Friend WithEvents TextBox17 As TextBox
+    Friend WithEvents TextBox18 As TextBox
+    Friend WithEvents TextBox19 As TextBox
+    Friend WithEvents TextBox20 As TextBox
+End Class

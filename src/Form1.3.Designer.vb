@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label33 As Label
+    Friend WithEvents ComboBox21 As ComboBox
+    Friend WithEvents Label34 As Label
+    Friend WithEvents ComboBox22 As ComboBox
+    Friend WithEvents Label35 As Label
+    Friend WithEvents ComboBox19 As ComboBox
+    Friend WithEvents Label36 As Label
+    Friend WithEvents ComboBox23 As ComboBox
+    Friend WithEvents Label37 As Label
+    Friend WithEvents ComboBox24 As ComboBox
+    Friend WithEvents ContextMenuStrip3 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripMenuItem
+    Friend WithEvents Label22 As Label
+    Friend WithEvents NewScoreModelToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClassicalWallMotionScoreToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NewScoreModelToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip4 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip5 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As ToolStripMenuItem
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents TextBox51 As TextBox
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents Label26 As Label
+    Friend WithEvents TextBox52 As TextBox
+    Friend WithEvents Label27 As Label
+    Friend WithEvents TextBox53 As TextBox
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Label29 As Label
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents RightVentricleToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ShowRightVentricleToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents HideRightVentricleToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RightVentricleToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ShowRightVentricleToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents HideRightVentricleToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ColorsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ColoredScoresToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NonColoredScoresToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ColorsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ColoredScoresToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents NonColoredScoresToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents MildHypokinesiaToolStripMenuItem As ToolStripMenuItem
+End Class

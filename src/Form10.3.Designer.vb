@@ -1,0 +1,52 @@
+Partial Class Form10
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents All7OptionsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TextBox29 As TextBox
+    Friend WithEvents ColoredScoresToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents NoncoloredScoresToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MedicalObservationsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents ReinitializeToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents MidAndApical4ChambersOnlyToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents All6ChambersToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents NumberOfOptionsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents OptionsNHADefaultToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents All7OptionsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ColorsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ColoredScoresToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NoncoloredScoresToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents MedicalObservationsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents Label4 As Label
+    Friend WithEvents ColorsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TextBox28 As TextBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents TextBox27 As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents TextBox26 As TextBox
+    Friend WithEvents TextBox25 As TextBox
+    Friend WithEvents TextBox21 As TextBox
+    Friend WithEvents TextBox17 As TextBox
+    Friend WithEvents TextBox13 As TextBox
+    Friend WithEvents TextBox9 As TextBox
+    Friend WithEvents TextBox5 As TextBox
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents PictureBox7 As PictureBox
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents PictureBox5 As PictureBox
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents TextBox35 As TextBox
+    Friend WithEvents ScoresUsedToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents SimplifiedWallMotionScoresDefaultToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CardiacMagneticResonanceScoresToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ScoresUsedToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SimplifiedWallMotionToolStripMenuItem As ToolStripMenuItem
+End Class
