@@ -29,10 +29,6 @@ Partial Public Class Form1
         ' Ajoutez une initialisation quelconque après l'appel InitializeComponent().
 
     End Sub
-    Private Declare Auto Function GetSystemMenu Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal bRevert As Integer) As IntPtr
-    Private Declare Auto Function GetMenuItemCount Lib "user32.dll" (ByVal hMenu As IntPtr) As Integer
-    Private Declare Function DrawMenuBar Lib "user32.dll" (ByVal hwnd As IntPtr) As Boolean
-    Private Declare Auto Function RemoveMenu Lib "user32.dll" (ByVal hMenu As IntPtr, ByVal nPosition As Integer, ByVal wFlags As Integer) As Integer
 
     Public Sub DisableCloseButton(hwnd As IntPtr)
 

@@ -11,7 +11,7 @@ Partial Public Class Form10
     ''' Entries stay ordered by their string key. Add throws on a key that is already present, while
     ''' assigning through the indexer replaces the entry.
     ''' </summary>
-    Public FicheMode5 As SortedList(Of String, Mode5)
+    Public FicheMode5 As New SortedList(Of String, Mode5)
     Public Switch As Integer
     ''' <summary>
     ''' Decimal keeps base-10 fractions exact. Dividing one of these by zero throws rather than
