@@ -38,7 +38,7 @@ Partial Public Class Form10
         TextBox28.Text = IIf(EfTotal1 = 0, "0", Format(CDec(EfTotal1), "##"))
         TextBox50.Text = IIf(EfTotal2 = 0, "0", Format(CDec(EfTotal2), "##"))
         GetGrandTotal3()
-        TextBox51.Text = Format(CDec(EfGrandTotal), "##")
+        TextBox51.Text = IIf(EfGrandTotal = 0, "0", Format(CDec(EfGrandTotal), "##"))
         ' No warning while EfGrandTotalCounter is 0. Otherwise the message appears on every
         ' recalculation that leaves the total under 10, not just when it first drops below.
         If EfGrandTotalCounter = 0 Then Exit Sub
