@@ -103,6 +103,8 @@ Partial Public Class Form1
         Dim ToolStrip As New ToolStrip
         ToolStrip = menu
         Ctl.ContextMenuStrip = menu
+        ' Mono's TextBox has an edit menu of its own, which would open instead of the grades.
+        Ctl.ContextMenu = Nothing
     End Sub
     Private Sub InitialiserTectboxes(Ctl As TextBox)
         ' N is the default grade; LimeGreen matches the N colour in every table.

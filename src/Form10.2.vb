@@ -482,6 +482,8 @@ Partial Public Class Form10
         Dim ts As New ToolStrip()
         ts = Menu
         Ctl.ContextMenuStrip = Menu
+        ' Mono's TextBox has an edit menu of its own, which would open instead of the grades.
+        Ctl.ContextMenu = Nothing
 
     End Sub
     Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CloseToolStripMenuItem.Click

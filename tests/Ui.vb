@@ -39,6 +39,8 @@ Public MustInherit Class Ui
     ''' </summary>
     Protected Shared Sub Grade(box As TextBox, code As String)
         Raise(box, "OnMouseHover")
+        ' A right-click opens the box's own ContextMenu, when it has one, instead of this menu.
+        Assert.IsNull(Field(box, "context_menu"), "a right-click opens another menu")
         Codes(box).Single(Function(i) i.Text.EndsWith("(" & code & ")")).PerformClick()
     End Sub
 
