@@ -20,6 +20,8 @@ Public Class Form14
         report &= "TOT (views 4 to 6): " & Form10.TextBox50.Text & " %" & vbCrLf
         report &= "TOTAL (SA+AP): " & Form10.TextBox51.Text & " %" & vbCrLf
         TextBox1.Text = report & vbCrLf & "OBSERVATIONS:" & vbCrLf
+        ' The user completes the report after its last line.
+        TextBox1.Select(TextBox1.TextLength, 0)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -17,6 +17,8 @@ Public Class Form5
             If Form1.LVEFModel = "4+" Then report &= "RV WMSI: " & Form1.TextBox54.Text & vbCrLf
         End If
         TextBox1.Text = report & vbCrLf & "OBSERVATIONS:" & vbCrLf
+        ' The user completes the report after its last line.
+        TextBox1.Select(TextBox1.TextLength, 0)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
