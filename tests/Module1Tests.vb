@@ -5,7 +5,7 @@ Public Class Module1Tests
 
     <Test>
     Public Sub ARecordSplitsAtEachPipe()
-        For Each record In {("0|N|Hyperkinesia Normal (N)|40|limeGreen", {"0", "N", "Hyperkinesia Normal (N)", "40", "limeGreen"}),
+        For Each record In {("ab|cd|e", {"ab", "cd", "e"}),
                             ("abc", {"abc"}), ("", {""}), ("a|", {"a", ""}), ("a||b", {"a", "", "b"})}
             ExtraireChampsDunEnregistrementFichierdelimite(record.Item1)
             CollectionAssert.AreEqual(record.Item2, Champs)
