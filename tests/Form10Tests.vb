@@ -148,10 +148,7 @@ Public Class Form10Tests
                               "TOT (views 4 to 6): 0 %" & vbCrLf & "TOTAL (SA+AP): 60 %" & vbCrLf, report.TextBox1.Text)
         StringAssert.DoesNotContain("View 1", report.TextBox1.Text)
 
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
-        SaveAs(report.SaveFileDialog1, file, Sub() report.Button1.PerformClick())
-        Assert.AreEqual(report.TextBox1.Text, IO.File.ReadAllText(file))
-        IO.File.Delete(file)
+        Assert.AreEqual(report.TextBox1.Text, SavedText(report.SaveFileDialog1, Sub() report.Button1.PerformClick()))
         Assert.IsTrue(NonCardPrinted)
 
         report.Button2.PerformClick()

@@ -179,10 +179,7 @@ Public Class Form1Tests
         StringAssert.DoesNotContain("RVEF", report.TextBox1.Text)
 
         report.TextBox1.AppendText("Akinetic basal segment.")
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
-        SaveAs(report.SaveFileDialog1, file, Sub() report.Button1.PerformClick())
-        Assert.AreEqual(report.TextBox1.Text, IO.File.ReadAllText(file))
-        IO.File.Delete(file)
+        Assert.AreEqual(report.TextBox1.Text, SavedText(report.SaveFileDialog1, Sub() report.Button1.PerformClick()))
         Assert.IsTrue(CardPrinted)
 
         report.Button2.PerformClick()

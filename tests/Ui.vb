@@ -86,9 +86,11 @@ Public MustInherit Class Ui
     End Function
 
     ''' <summary>
-    ''' Runs the action and answers the save dialog it opens with the file name.
+    ''' Runs the action, answers the save dialog it opens with a new file name, and returns what
+    ''' was written to that file.
     ''' </summary>
-    Protected Shared Sub SaveAs(dialog As SaveFileDialog, fileName As String, action As Action)
+    Protected Shared Function SavedText(dialog As SaveFileDialog, action As Action) As String
+        Dim fileName = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         Using t As New Timer With {.Interval = 50}
             AddHandler t.Tick, Sub()
                                    Dim name As ComboBox = Field(dialog, "fileNameComboBox")
@@ -100,6 +102,9 @@ Public MustInherit Class Ui
             t.Start()
             action()
         End Using
-    End Sub
+        Dim text = IO.File.ReadAllText(fileName)
+        IO.File.Delete(fileName)
+        Return text
+    End Function
 
 End Class
