@@ -223,6 +223,7 @@ Partial Public Class Form1
         ' Take a snapshot of the size of this form.
         Dim s As Size = Me.Size
         ' Create a memory bitmap of the same size as the form.
+        memoryImage?.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         ' Create a graphics object from the memory bitmap.
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
@@ -234,6 +235,8 @@ Partial Public Class Form1
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     ''' <summary>
     ''' Every score box passes CurrentTextBox3 as the source name and its own text as the value to

@@ -219,22 +219,22 @@ Partial Public Class Form10
 
         CheckBox1.Checked = False
         CheckBox1.CheckState = CheckState.Unchecked
-        CheckBox1.Text = "Non" & vbCrLf & "evaluated"
+        CheckBox1.Text = "Non " & vbCrLf & "evaluated"
         CheckBox1.ForeColor = Color.Red
 
         CheckBox3.Checked = False
         CheckBox3.CheckState = CheckState.Unchecked
-        CheckBox3.Text = "Non" & vbCrLf & "evaluated"
+        CheckBox3.Text = "Non " & vbCrLf & "evaluated"
         CheckBox3.ForeColor = Color.Red
 
         CheckBox5.Checked = False
         CheckBox5.CheckState = CheckState.Unchecked
-        CheckBox5.Text = "Non" & vbCrLf & "evaluated"
+        CheckBox5.Text = "Non " & vbCrLf & "evaluated"
         CheckBox5.ForeColor = Color.Red
 
         CheckBox6.Checked = False
         CheckBox6.CheckState = CheckState.Unchecked
-        CheckBox6.Text = "Non" & vbCrLf & "evaluated"
+        CheckBox6.Text = "Non " & vbCrLf & "evaluated"
         CheckBox6.ForeColor = Color.Red
 
         Calcultotal2a()
@@ -271,7 +271,7 @@ Partial Public Class Form10
         Else
             Ef2Visible = 0
             CheckBox2.Checked = False
-            CheckBox2.Text = "Non" + vbCrLf + "evaluated"
+            CheckBox2.Text = "Non " + vbCrLf + "evaluated"
             CheckBox2.ForeColor = Color.Red
 
             ShowHide3(False)
@@ -306,7 +306,7 @@ Partial Public Class Form10
         Else
             Ef1Visible = 0
             CheckBox1.Checked = False
-            CheckBox1.Text = "Non" + vbCrLf + "evaluated"
+            CheckBox1.Text = "Non " + vbCrLf + "evaluated"
             CheckBox1.ForeColor = Color.Red
             ShowHide2(False)
             If OneBoxChecked Then
@@ -327,7 +327,7 @@ Partial Public Class Form10
         Else
             Ef3Visible = 0
             CheckBox3.Checked = False
-            CheckBox3.Text = "Non" + vbCrLf + "evaluated"
+            CheckBox3.Text = "Non " + vbCrLf + "evaluated"
             CheckBox3.ForeColor = Color.Red
             ShowHide4(False)
             If OneBoxChecked Then Calcultotal2a()
@@ -346,7 +346,7 @@ Partial Public Class Form10
         Else
             Ef4Visible = 0
             CheckBox4.Checked = False
-            CheckBox4.Text = "Non" + vbCrLf + "evaluated"
+            CheckBox4.Text = "Non " + vbCrLf + "evaluated"
             CheckBox4.ForeColor = Color.Red
             ShowHide6(False)
             If OneBoxChecked Then Calcultotal2a()
@@ -365,7 +365,7 @@ Partial Public Class Form10
         Else
             Ef5Visible = 0
             CheckBox5.Checked = False
-            CheckBox5.Text = "Non" + vbCrLf + "evaluated"
+            CheckBox5.Text = "Non " + vbCrLf + "evaluated"
             CheckBox5.ForeColor = Color.Red
             ShowHide7(False)
             If OneBoxChecked Then Calcultotal2a()
@@ -384,7 +384,7 @@ Partial Public Class Form10
         Else
             Ef6Visible = 0
             CheckBox6.Checked = False
-            CheckBox6.Text = "Non" + vbCrLf + "evaluated"
+            CheckBox6.Text = "Non " + vbCrLf + "evaluated"
             CheckBox6.ForeColor = Color.Red
             ShowHide8(False)
             If OneBoxChecked Then Calcultotal2a()

@@ -51,6 +51,13 @@ Public Class Form10Tests
         Assert.IsTrue(f.TextBox5.Visible AndAlso f.TextBox29.Visible)
         Assert.IsFalse(f.TextBox1.Visible)
         CollectionAssert.AreEqual({"60", "60", "60"}, Totals(f))
+
+        f.CheckBox2.Checked = False
+        f.CheckBox4.Checked = False
+        Dim validEvaluation = GetType(Form10).GetMethod("ValidEvaluation", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim shown = MessageBoxes(Sub() validEvaluation.Invoke(f, Nothing))
+        Assert.That(shown.Single(), Does.StartWith("ERROR / WARNING: WARNING - WARNING - WARNING: All 6 evaluation areas are de-activated."))
+        Assert.IsFalse(f.OneBoxChecked)
     End Sub
 
     <Test>
