@@ -57,7 +57,7 @@ Public MustInherit Class Ui
     End Sub
 
     ''' <summary>
-    ''' A private field of the toolkit's own dialogs, declared in the type or a base type.
+    ''' A private field of the toolkit's own controls and dialogs, declared in the type or a base type.
     ''' </summary>
     Private Shared Function Field(owner As Object, name As String) As Object
         Dim t = owner.GetType()
