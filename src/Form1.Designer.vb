@@ -107,7 +107,7 @@ Partial Class Form1
         Me.ClassicalWallMotionScoreToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OtherDiagnosticModelsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Initialiser3ValeursToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Ré0initialiserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RéinitialiserToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.RightVentricleToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShowRightVentricleToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.HideRightVentricleToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -1164,7 +1164,7 @@ Partial Class Form1
         '
         'OtherDiagnosticModelsToolStripMenuItem
         '
-        Me.OtherDiagnosticModelsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Initialiser3ValeursToolStripMenuItem1, Me.Ré0initialiserToolStripMenuItem})
+        Me.OtherDiagnosticModelsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Initialiser3ValeursToolStripMenuItem1, Me.RéinitialiserToolStripMenuItem1})
         Me.OtherDiagnosticModelsToolStripMenuItem.Name = "OtherDiagnosticModelsToolStripMenuItem"
         Me.OtherDiagnosticModelsToolStripMenuItem.Size = New System.Drawing.Size(270, 26)
         Me.OtherDiagnosticModelsToolStripMenuItem.Text = "Other Diagnostic Models"
@@ -1176,11 +1176,11 @@ Partial Class Form1
         Me.Initialiser3ValeursToolStripMenuItem1.Size = New System.Drawing.Size(393, 26)
         Me.Initialiser3ValeursToolStripMenuItem1.Text = "3 Diagnostics Model"
         '
-        'Ré0initialiserToolStripMenuItem
+        'RéinitialiserToolStripMenuItem1
         '
-        Me.Ré0initialiserToolStripMenuItem.Name = "Ré0initialiserToolStripMenuItem"
-        Me.Ré0initialiserToolStripMenuItem.Size = New System.Drawing.Size(393, 26)
-        Me.Ré0initialiserToolStripMenuItem.Text = "7 Diagnostics Model (More complex analysis)"
+        Me.RéinitialiserToolStripMenuItem1.Name = "RéinitialiserToolStripMenuItem1"
+        Me.RéinitialiserToolStripMenuItem1.Size = New System.Drawing.Size(393, 26)
+        Me.RéinitialiserToolStripMenuItem1.Text = "7 Diagnostics Model (More complex analysis)"
         '
         'RightVentricleToolStripMenuItem1
         '

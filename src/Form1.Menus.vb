@@ -243,83 +243,83 @@ Partial Public Class Form1
     ''' copy.
     ''' </summary>
     Private Sub TextBox1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox1.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox1.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox1.Text)
     End Sub
     Private Sub TextBox2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox2.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox2.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox2.Text)
     End Sub
     Private Sub TextBox3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox3.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox3.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox3.Text)
     End Sub
     Private Sub TextBox4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox4.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox4.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox4.Text)
     End Sub
     Private Sub TextBox5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox5.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox5.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox5.Text)
     End Sub
     Private Sub TextBox6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox6.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox6.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox6.Text)
     End Sub
     Private Sub TextBox7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox7.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox7.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox7.Text)
     End Sub
     Private Sub TextBox8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox8.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox8.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox8.Text)
     End Sub
     Private Sub TextBox9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox9.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox9.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox9.Text)
     End Sub
     Private Sub TextBox10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox10.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox10.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox10.Text)
     End Sub
     Private Sub TextBox11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox11.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox11.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox11.Text)
     End Sub
     Private Sub TextBox12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox12.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox12.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox12.Text)
     End Sub
     Private Sub TextBox13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox13.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox13.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox13.Text)
     End Sub
     Private Sub TextBox14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox14.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox14.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox14.Text)
     End Sub
     Private Sub TextBox15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox15.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox15.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox15.Text)
     End Sub
     Private Sub TextBox16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox16.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox16.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox16.Text)
     End Sub
     Private Sub TextBox34_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox34.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox34.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox34.Text)
     End Sub
     Private Sub TextBox35_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox35.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox35.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox35.Text)
     End Sub
     Private Sub TextBox36_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox36.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox36.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox36.Text)
     End Sub
     Private Sub TextBox37_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox37.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox37.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox37.Text)
     End Sub
     Private Sub TextBox38_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox38.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox38.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox38.Text)
     End Sub
     Private Sub TextBox39_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox39.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox39.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox39.Text)
     End Sub
     Private Sub TextBox40_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox40.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox40.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox40.Text)
     End Sub
     Private Sub TextBox41_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox41.Click
-        CppierCollerInfo(CurrentTextBox3, TextBox41.Text)
+        CopierCollerInfo(CurrentTextBox3, TextBox41.Text)
     End Sub
     ''' <summary>
     ''' Two-click copy. The first click records the clicked score's text and looks up its index. The
     ''' second click applies that index through SelectedMenuItemMaintenance2 and returns both flags
     ''' to 0.
     ''' </summary>
-    Sub CppierCollerInfo(Sourcetextbox2 As String, sourcetext2 As String)
+    Sub CopierCollerInfo(Sourcetextbox2 As String, sourcetext2 As String)
         SourceTextbox = Sourcetextbox2
         ' This test must run before FirstClick is set below. Otherwise the first click would also
         ' set SecondClick and finish the copy at once.

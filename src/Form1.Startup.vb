@@ -106,7 +106,7 @@ Partial Public Class Form1
         ' Mono's TextBox has an edit menu of its own, which would open instead of the grades.
         Ctl.ContextMenu = Nothing
     End Sub
-    Private Sub InitialiserTectboxes(Ctl As TextBox)
+    Private Sub InitialiserTextboxes(Ctl As TextBox)
         ' N is the default grade; LimeGreen matches the N colour in every table.
         Ctl.Text = "N"
         If ColoredScores = True Then

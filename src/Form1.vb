@@ -166,7 +166,7 @@ Partial Public Class Form1
     Friend WithEvents Label41 As Label
     Friend WithEvents OtherDiagnosticModelsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Initialiser3ValeursToolStripMenuItem1 As ToolStripMenuItem
-    Friend WithEvents Ré0initialiserToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RéinitialiserToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents OtherToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents DiagnosticsModelToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents DiagnosticsModelToolStripMenuItem1 As ToolStripMenuItem

@@ -47,9 +47,9 @@ Partial Public Class Form10
 
 
     Private Sub TextBox1_Click(sender As Object, e As EventArgs) Handles TextBox1.Click
-        CppierCollerInfo2(TextBox1)
+        CopierCollerInfo2(TextBox1)
     End Sub
-    Public Sub CppierCollerInfo2(txt As TextBox)
+    Public Sub CopierCollerInfo2(txt As TextBox)
         ' This test must come before the FirstClick = 0 block. On the first click FirstClick is
         ' still 0, so SecondClick stays 0 and nothing is applied. If the order were swapped, a
         ' single click would be treated as both clicks.
@@ -90,23 +90,23 @@ Partial Public Class Form10
     End Sub
 
     Private Sub TextBox5_Click(sender As Object, e As EventArgs) Handles TextBox5.Click
-        CppierCollerInfo2(TextBox5)
+        CopierCollerInfo2(TextBox5)
     End Sub
 
     Private Sub TextBox9_Click(sender As Object, e As EventArgs) Handles TextBox9.Click
-        CppierCollerInfo2(TextBox9)
+        CopierCollerInfo2(TextBox9)
     End Sub
 
     Private Sub TextBox29_Click(sender As Object, e As EventArgs) Handles TextBox29.Click
-        CppierCollerInfo2(TextBox29)
+        CopierCollerInfo2(TextBox29)
     End Sub
 
     Private Sub TextBox32_Click(sender As Object, e As EventArgs) Handles TextBox32.Click
-        CppierCollerInfo2(TextBox32)
+        CopierCollerInfo2(TextBox32)
     End Sub
 
     Private Sub TextBox35_Click(sender As Object, e As EventArgs) Handles TextBox35.Click
-        CppierCollerInfo2(TextBox35)
+        CopierCollerInfo2(TextBox35)
     End Sub
 
     Private Sub Form10_Click(sender As Object, e As EventArgs) Handles Me.Click
