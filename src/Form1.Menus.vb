@@ -232,7 +232,7 @@ Partial Public Class Form1
         ' Each GetHdc must be matched by ReleaseHdc on the same Graphics before that Graphics is
         ' drawn with again.
         Dim dc2 As IntPtr = memoryGraphics.GetHdc
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
         memoryGraphics.Dispose()

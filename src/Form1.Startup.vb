@@ -39,13 +39,12 @@ Partial Public Class Form1
 
             ' A count of 0 means there is nothing to remove, and the menu bar is not redrawn.
             If MenuItemCount > 0 Then
-                RemoveMenu(hMenu, MenuItemCount - 1, &H1400)
+                RemoveMenu(hMenu, MenuItemCount - 1, MF_BYPOSITION Or MF_REMOVE)
                 ' The last item is removed before the one above it. Removing by position shifts
                 ' later items up, so the reverse order would leave the second index pointing past
-                ' the end. &H1400 is MF_REMOVE with MF_BYPOSITION. In a standard system menu, the
-                ' last two items are Close and the separator above it, and removing Close also
-                ' greys the title-bar X.
-                RemoveMenu(hMenu, MenuItemCount - 2, &H1400)
+                ' the end. In a standard system menu, the last two items are Close and the separator
+                ' above it, and removing Close also greys the title-bar X.
+                RemoveMenu(hMenu, MenuItemCount - 2, MF_BYPOSITION Or MF_REMOVE)
                 DrawMenuBar(hwnd)
             End If
         End If

@@ -587,9 +587,8 @@ Partial Public Class Form10
         Msg = Msg & "    (16 EF new Score or Classical WMS Motion method)" & vbNewLine
 
 
-        ' With only an OK button, the result is 1 (DialogResult.OK).
         rep = MessageBox.Show(Msg, "WARNING : Overestimation of the LVEF ", MessageBoxButtons.OK, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
-        If rep = 1 Then    'OK
+        If rep = DialogResult.OK Then
             Exit Sub
         End If
 
@@ -603,7 +602,7 @@ Partial Public Class Form10
         Msg = Msg & "but it is a more complex analysis. " & vbNewLine
 
         rep = MessageBox.Show(Msg, "WARNING : Estimation of the LVEF ", MessageBoxButtons.OK, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
-        If rep = 1 Then    'OK
+        If rep = DialogResult.OK Then
             Exit Sub
         End If
 
