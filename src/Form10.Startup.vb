@@ -541,7 +541,7 @@ Partial Public Class Form10
         Dim Selection As String
         ' "2" is the FicheMode5 key for Akinesia. Each grading handler passes its record key as
         ' text.
-        Selection = CType(2, String)
+        Selection = "2"
         SelectedMenuItemMaintenance5(Selection)
         ' Clearing the click counters and source and target names discards any pending click pair
         ' once a grade is chosen from the menu.
@@ -554,7 +554,7 @@ Partial Public Class Form10
     Private Sub AneurysmANToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AneurysmANToolStripMenuItem.Click
 
         Dim Selection As String
-        Selection = CType(6, String)
+        Selection = "6"
         SelectedMenuItemMaintenance5(Selection)
         FirstClick = 0
         SecondClick = 0
@@ -566,7 +566,7 @@ Partial Public Class Form10
     Private Sub DyskinesiaDToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DyskinesiaDToolStripMenuItem.Click
 
         Dim Selection As String
-        Selection = CType(5, String)
+        Selection = "5"
         SelectedMenuItemMaintenance5(Selection)
         FirstClick = 0
         SecondClick = 0
@@ -611,7 +611,7 @@ Partial Public Class Form10
     Private Sub HypokinesiaHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HypokinesiaHToolStripMenuItem.Click, ToolStripMenuItem2.Click
 
         Dim Selection As String
-        Selection = CType(1, String)
+        Selection = "1"
         SelectedMenuItemMaintenance5(Selection)
         FirstClick = 0
         SecondClick = 0
@@ -622,7 +622,7 @@ Partial Public Class Form10
     Private Sub MildHypokinesiaMHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MildHypokinesiaMHToolStripMenuItem.Click
 
         Dim Selection As String
-        Selection = CType(3, String)
+        Selection = "3"
         SelectedMenuItemMaintenance5(Selection)
         FirstClick = 0
         SecondClick = 0
@@ -633,7 +633,7 @@ Partial Public Class Form10
     Private Sub NormalHyperkinesiaNToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NormalHyperkinesiaNToolStripMenuItem.Click, ToolStripMenuItem1.Click
 
         Dim Selection As String
-        Selection = CType(0, String)
+        Selection = "0"
         SelectedMenuItemMaintenance5(Selection)
         FirstClick = 0
         SecondClick = 0
@@ -644,7 +644,7 @@ Partial Public Class Form10
     Private Sub SevereHypokinesiaSHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SevereHypokinesiaSHToolStripMenuItem.Click
 
         Dim Selection As String
-        Selection = CType(4, String)
+        Selection = "4"
         SelectedMenuItemMaintenance5(Selection)
         FirstClick = 0
         SecondClick = 0

@@ -26,23 +26,23 @@ Partial Public Class Form10
         Ef6 = IIf(CheckBox6.Checked, CDec(TextBox44.Text), 0)
         ' Format with "##" turns 0 into an empty string, so zero is written as "0" by hand. Other
         ' values round to whole numbers: 37.6 shows as "38".
-        TextBox25.Text = IIf(Ef1 = 0, "0", Format(CDec(Ef1), "##"))
-        TextBox26.Text = IIf(Ef2 = 0, "0", Format(CDec(Ef2), "##"))
-        TextBox27.Text = IIf(Ef3 = 0, "0", Format(CDec(Ef3), "##"))
-        TextBox47.Text = IIf(Ef4 = 0, "0", Format(CDec(Ef4), "##"))
-        TextBox48.Text = IIf(Ef5 = 0, "0", Format(CDec(Ef5), "##"))
-        TextBox49.Text = IIf(Ef6 = 0, "0", Format(CDec(Ef6), "##"))
+        TextBox25.Text = IIf(Ef1 = 0, "0", Format(Ef1, "##"))
+        TextBox26.Text = IIf(Ef2 = 0, "0", Format(Ef2, "##"))
+        TextBox27.Text = IIf(Ef3 = 0, "0", Format(Ef3, "##"))
+        TextBox47.Text = IIf(Ef4 = 0, "0", Format(Ef4, "##"))
+        TextBox48.Text = IIf(Ef5 = 0, "0", Format(Ef5, "##"))
+        TextBox49.Text = IIf(Ef6 = 0, "0", Format(Ef6, "##"))
         GetTotal1()
         ' The subtotals are read only after GetTotal1 has been called, so keep that call above
         ' these two lines.
-        TextBox28.Text = IIf(EfTotal1 = 0, "0", Format(CDec(EfTotal1), "##"))
-        TextBox50.Text = IIf(EfTotal2 = 0, "0", Format(CDec(EfTotal2), "##"))
+        TextBox28.Text = IIf(EfTotal1 = 0, "0", Format(EfTotal1, "##"))
+        TextBox50.Text = IIf(EfTotal2 = 0, "0", Format(EfTotal2, "##"))
         GetGrandTotal3()
-        TextBox51.Text = IIf(EfGrandTotal = 0, "0", Format(CDec(EfGrandTotal), "##"))
+        TextBox51.Text = IIf(EfGrandTotal = 0, "0", Format(EfGrandTotal, "##"))
         ' No warning while EfGrandTotalCounter is 0. Otherwise the message appears on every
         ' recalculation that leaves the total under 10, not just when it first drops below.
         If EfGrandTotalCounter = 0 Then Exit Sub
-        If CDec(EfGrandTotal) < 10 Then MessageBox.Show("WARNING / ERROR : The computed score is now under 10%", "WARNING / ERROR", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        If EfGrandTotal < 10 Then MessageBox.Show("WARNING / ERROR : The computed score is now under 10%", "WARNING / ERROR", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
 
