@@ -33,8 +33,6 @@ Partial Public Class Form1
     Sub ChargerComboBoxes2(Ctl As ComboBox, txt2 As TextBox)
         ' Clearing first keeps repeated loads from adding the names twice.
         Ctl.Items.Clear()
-        Dim diag As Mode2
-        diag = New Mode2
         For n As Integer = 0 To FicheMode2.Count - 1
             Ctl.Items.Add(FicheMode2(n).Nom2)
         Next
@@ -62,8 +60,6 @@ Partial Public Class Form1
     End Sub
     Sub ChargerComboBoxes3(Ctl As ComboBox, txt2 As TextBox)
         Ctl.Items.Clear()
-        Dim diag As Mode3
-        diag = New Mode3
         For n As Integer = 0 To FicheMode3.Count - 1
             Ctl.Items.Add(FicheMode3(n).Nom3)
         Next
@@ -108,8 +104,6 @@ Partial Public Class Form1
     End Sub
     Sub ChargerComboBoxes4(Ctl As ComboBox, txt2 As TextBox)
         Ctl.Items.Clear()
-        Dim diag As Mode4
-        diag = New Mode4
         For n As Integer = 0 To FicheMode4.Count - 1
             Ctl.Items.Add(FicheMode4(n).Nom4)
         Next
@@ -122,8 +116,6 @@ Partial Public Class Form1
     End Sub
     Sub ChargerComboBoxes5(Ctl As ComboBox, txt2 As TextBox)
         Ctl.Items.Clear()
-        Dim diag As Mode6
-        diag = New Mode6
         For n As Integer = 0 To FicheMode6.Count - 1
             Ctl.Items.Add(FicheMode6(n).Nom6)
         Next
@@ -344,7 +336,6 @@ Partial Public Class Form1
     Sub TrouverSourceIndex(SText As String)
         If LVEFModel = "7" Then
             Dim diag As Mode1
-            diag = New Mode1
 
             For n As Integer = 0 To FicheMode1.Count - 1
                 diag = FicheMode1(n)
@@ -357,7 +348,6 @@ Partial Public Class Form1
         End If
         If LVEFModel = "3" Then
             Dim diag As Mode2
-            diag = New Mode2
 
             For n As Integer = 0 To FicheMode2.Count - 1
                 diag = FicheMode2(n)
@@ -370,7 +360,6 @@ Partial Public Class Form1
         End If
         If LVEFModel = "4" Then
             Dim diag As Mode3
-            diag = New Mode3
 
             For n As Integer = 0 To FicheMode3.Count - 1
                 diag = FicheMode3(n)
@@ -383,7 +372,6 @@ Partial Public Class Form1
         End If
         If LVEFModel = "4+" Then
             Dim diag As Mode4
-            diag = New Mode4
 
             For n As Integer = 0 To FicheMode4.Count - 1
                 diag = FicheMode4(n)
@@ -418,7 +406,7 @@ Partial Public Class Form1
     Private Sub ShowRightVentricleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ShowRightVentricleToolStripMenuItem.Click
         ' Model "4" refuses to show the right ventricle and leaves every control as it was.
         If LVEFModel = "4" Then
-            Dim Resultat As DialogResult = MessageBox.Show("You should use the 'LVEF by Classical Wall Motion Score' option to evaluate the right ventricule.",
+            MessageBox.Show("You should use the 'LVEF by Classical Wall Motion Score' option to evaluate the right ventricule.",
                                               "A better option is available",
                                                MessageBoxButtons.OK,
                                                MessageBoxIcon.Information)

@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' These menu items forward to the grade handlers, so both menus apply a grade the same way.
     ''' </summary>
@@ -149,8 +147,7 @@ Partial Public Class Form1
             msg2 = "Legend - Classical Wall Motion Score Model"
         End If
 
-        Dim res As DialogResult
-        res = MessageBox.Show(msg, msg2, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(msg, msg2, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 

@@ -42,8 +42,7 @@ Partial Public Class Form1
             End If
             txt.Text = FicheMode3z.Code3
             txt.BackColor = colorscore
-            Dim FicheMode6z = New Mode6
-            FicheMode6z = FicheMode6(cle)
+            Dim FicheMode6z = FicheMode6(cle)
             RightVentricleScore = FicheMode6z.Getscore6()
             ' noter si champs Pourcentage <> 50%
             If Mid(txt2.Name, 8, 2) > 41 And Mid(txt2.Name, 8, 2) < 50 Then
@@ -110,8 +109,7 @@ Partial Public Class Form1
             End If
             txt.Text = FicheMode1z.Code1
             txt.BackColor = colorscore
-            Dim FicheMode6z = New Mode6
-            FicheMode6z = FicheMode6(cle)
+            Dim FicheMode6z = FicheMode6(cle)
             RightVentricleScore = FicheMode6z.Getscore6()
             ' noter si champs Pourcentage <> 50%
             If Mid(txt2.Name, 8, 2) > 41 And Mid(txt2.Name, 8, 2) < 50 Then
@@ -154,8 +152,7 @@ Partial Public Class Form1
             ' fall below 42 or above 51 get the left ventricle score from FicheMode2, while fields
             ' 42 to 51 show Pourcentage6.
             If CInt(Mid(txt2.Name, 8, 2)) < 42 Or CInt(Mid(txt2.Name, 8, 2)) > 51 Then
-                Dim FicheMode2z = New Mode2
-                FicheMode2z = FicheMode2(cle)
+                Dim FicheMode2z = FicheMode2(cle)
                 LeftVentricleScore = FicheMode2z.Getscore2()
                 txt2.Text = LeftVentricleScore
             Else
@@ -256,8 +253,7 @@ Partial Public Class Form1
             End If
             txt.Text = FicheMode3z.Code3
             txt.BackColor = colorscore
-            Dim FicheMode6z = New Mode6
-            FicheMode6z = FicheMode6(cle)
+            Dim FicheMode6z = FicheMode6(cle)
             RightVentricleScore = FicheMode6z.Getscore6()
             ' noter si champs Pourcentage <> 50%
             If Mid(txt2.Name, 8, 2) > 41 And Mid(txt2.Name, 8, 2) < 50 Then
@@ -323,8 +319,7 @@ Partial Public Class Form1
             End If
             txt.Text = FicheMode1z.Code1
             txt.BackColor = colorscore
-            Dim FicheMode6z = New Mode6
-            FicheMode6z = FicheMode6(cle)
+            Dim FicheMode6z = FicheMode6(cle)
             RightVentricleScore = FicheMode6z.Getscore6()
             ' noter si champs Pourcentage <> 50%
             If Mid(txt2.Name, 8, 2) > 41 And Mid(txt2.Name, 8, 2) < 50 Then
@@ -363,8 +358,7 @@ Partial Public Class Form1
             txt.Text = FicheMode6z.Code6
             txt.BackColor = colorscore
             If CInt(Mid(txt2.Name, 8, 2)) < 42 Or CInt(Mid(txt2.Name, 8, 2)) > 51 Then
-                Dim FicheMode2z = New Mode2
-                FicheMode2z = FicheMode2(cle)
+                Dim FicheMode2z = FicheMode2(cle)
                 LeftVentricleScore = FicheMode2z.Getscore2()
                 txt2.Text = LeftVentricleScore
             Else

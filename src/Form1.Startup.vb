@@ -99,8 +99,6 @@ Partial Public Class Form1
         ClassicalWallMotionScoreToolStripMenuItem_Click(sender, e)
     End Sub
     Private Sub InitialiserTextboxesContextMenu(Ctl As TextBox, menu As ContextMenuStrip)
-        Dim ToolStrip As New ToolStrip
-        ToolStrip = menu
         Ctl.ContextMenuStrip = menu
         ' Mono's TextBox has an edit menu of its own, which would open instead of the grades.
         Ctl.ContextMenu = Nothing
@@ -134,7 +132,6 @@ Partial Public Class Form1
     End Sub
     Public Sub ChargerComboBoxes(Ctl As ComboBox, txt2 As TextBox)
         Ctl.Items.Clear()
-        Dim NewMode As New Mode1
         For i As Integer = 0 To FicheMode1.Count - 1
             ' With a String key, Item(i) looks records up by the key CStr(i), not by position.
             ' Keys must therefore run "0" to Count-1 with no gaps, or the lookup throws.

@@ -479,8 +479,6 @@ Partial Public Class Form10
     ''' </summary>
     Public Sub InitialiserTextboxesContextMenu2(Ctl As TextBox, Menu As ContextMenuStrip)
 
-        Dim ts As New ToolStrip()
-        ts = Menu
         Ctl.ContextMenuStrip = Menu
         ' Mono's TextBox has an edit menu of its own, which would open instead of the grades.
         Ctl.ContextMenu = Nothing

@@ -71,7 +71,7 @@ Partial Public Class Form10
     End Sub
 
     Public Sub TrouverSourceIndex2(SText As String)
-        Dim F5 As New Mode5
+        Dim F5 As Mode5
         Dim i As Integer
 
         ' Keys are expected to be "0" to Count-1. A missing key makes Item throw. The first entry
@@ -246,11 +246,7 @@ Partial Public Class Form10
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim myMsg As String = ""
-        Dim myLegend As String = ""
-        myMsg = Legende5
-        myLegend = "Legend - Scores"
-        Dim resultOK As DialogResult = MessageBox.Show(myMsg, myLegend, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(Legende5, "Legend - Scores", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 
@@ -286,7 +282,7 @@ Partial Public Class Form10
            CheckBox4.Text = "Non " + vbCrLf + "evaluated" And
            CheckBox5.Text = "Non " + vbCrLf + "evaluated" And
            CheckBox6.Text = "Non " + vbCrLf + "evaluated" Then
-            Dim resultOK As DialogResult = MessageBox.Show("WARNING - WARNING - WARNING: All 6 evaluation areas are de-activated." + vbCrLf + vbCrLf +
+            MessageBox.Show("WARNING - WARNING - WARNING: All 6 evaluation areas are de-activated." + vbCrLf + vbCrLf +
                                                            "ACTIVATE at least one (1) area for evaluation.",
                                                            "ERROR / WARNING", MessageBoxButtons.OK, MessageBoxIcon.Information)
             OneBoxChecked = False
@@ -493,12 +489,7 @@ Partial Public Class Form10
         myMsg += "   Arch Cardiovasc Dis. 2012; " + vbCrLf
         myMsg += "   105(2),91-98" + vbCrLf
 
-        Dim myMsg2 As String = ""
-        Dim myMsg3 As String = ""
-        myMsg2 = myMsg
-        myMsg3 = "References"
-
-        Dim resultOK As DialogResult = MessageBox.Show(myMsg2, myMsg3, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(myMsg, "References", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
     Private Sub SimplifiedWallMotionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SimplifiedWallMotionToolStripMenuItem.Click
